@@ -4,7 +4,6 @@
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum IntervalAutoMode
-        FixedCount
         VariableCount
     End Enum
 
