@@ -60,10 +60,9 @@ Public Class Form1
             'Theta variable holds the angle which differs from index to index. Theta, if said in degrees can be denoted as (180/(Num-1))*i 
             'for "i" as index from 0 to Num-1. Since Num = Angle/StepSize, replacing Num in above expression, we get (Angle*i)/StepSize for "i" as index of table
             Theta = StepSize * Ct1
-            ' CLng rounds to the nearest whole number, halves to even, so the \ 1 after it changes
-            ' nothing. With Peak 250, Num 32 and Angle 180, entry 1 is 250 * sin(5.625 degrees) =
-            ' 24.50, stored as 25.
-            Temp = CLng(Math.Sin(StepSize * Ct1) * Peak) \ 1
+            ' CLng rounds to the nearest whole number, halves to even. With Peak 250, Num 32 and
+            ' Angle 180, entry 1 is 250 * sin(5.625 degrees) = 24.50, stored as 25.
+            Temp = CLng(Math.Sin(StepSize * Ct1) * Peak)
             ' Entries go negative when Offset is below Peak and Angle passes 180 degrees.
             Chain = Chain & Int(Temp + Offset) 'appending result for each "i" into string Chain. Be noted that there are additional steps of recording to string that are taken for emabling a user
             'to be able to redirect values from textbox txtValues to another textbox.
@@ -85,7 +84,7 @@ Public Class Form1
                     Theta = StepSize * Ct2
                     ' Recomputes the first loop's values so the chart shows every repeated set,
                     ' matching the text.
-                    Temp = CLng(Math.Sin(Theta) * Peak) \ 1   'Returning Double Sine Value
+                    Temp = CLng(Math.Sin(Theta) * Peak)   'Returning Double Sine Value
                     SineChart.Series(0).Points.Add(Temp + Offset) 'Adding points to the chart
                 Next
             Next
