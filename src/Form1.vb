@@ -62,7 +62,7 @@ Public Class Form1
             Theta = StepSize * Ct1
             ' CLng rounds to the nearest whole number, halves to even. With Peak 250, Num 32 and
             ' Angle 180, entry 1 is 250 * sin(5.625 degrees) = 24.50, stored as 25.
-            Temp = CLng(Math.Sin(StepSize * Ct1) * Peak)
+            Temp = CLng(Math.Sin(Theta) * Peak)
             ' Entries go negative when Offset is below Peak and Angle passes 180 degrees.
             Chain = Chain & Int(Temp + Offset) 'appending result for each "i" into string Chain. Be noted that there are additional steps of recording to string that are taken for emabling a user
             'to be able to redirect values from textbox txtValues to another textbox.
